@@ -83,8 +83,8 @@ Public Class Config
         Change3.Value = My.Settings.Text3
         Change4.Value = My.Settings.Text4
 
-        ' MaxLines must lie between 1 and 4, or this assignment throws.
-        iMaxRows.Value = My.Settings.MaxLines
+        ' A MaxLines outside 1 to 4 shows as the nearest of the two.
+        iMaxRows.Value = Math.Min(Math.Max(My.Settings.MaxLines, iMaxRows.Minimum), iMaxRows.Maximum)
 
         txtKurz.Text = My.Settings.Kurzzeichen
         bInsertOrder.Checked = My.Settings.insert_order

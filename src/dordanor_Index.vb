@@ -109,7 +109,7 @@ Public Class dordanor_Index
             Err.Clear()
             dordanorCheckPageOpen = False
         Else ' no error
-            dordanorCheckPageOpen = False
+            dordanorCheckPageOpen = True
         End If
 
     End Function
@@ -298,11 +298,11 @@ Public Class dordanor_Index
 
     ''' <summary>
     ''' Returns the first row whose given column is blank in aIndex, or -1 when rows 0..MaxLines are
-    ''' all filled. MaxLines 0 means all rows.
+    ''' all filled. A negative MaxLines means all rows.
     ''' </summary>
-    Private Function findEmptyRow(ByRef Index As Array, ByVal field As Integer, Optional ByVal MaxLines As Integer = 0) As Integer
+    Private Function findEmptyRow(ByRef Index As Array, ByVal field As Integer, Optional ByVal MaxLines As Integer = -1) As Integer
         Dim j As Integer = -1
-        If MaxLines = 0 Or MaxLines > UBound(Index, 1) Then MaxLines = UBound(Index, 1)
+        If MaxLines < 0 Or MaxLines > UBound(Index, 1) Then MaxLines = UBound(Index, 1)
         If field >= LBound(Index, 2) Or field <= UBound(Index, 2) Then
             For k As Integer = LBound(Index, 1) To MaxLines
                 If String.IsNullOrWhiteSpace(aIndex(k, field)) Then
@@ -318,9 +318,9 @@ Public Class dordanor_Index
     ''' <summary>
     ''' Returns the first row whose index column equals str exactly (case-sensitive), or -1.
     ''' </summary>
-    Private Function findRowWithEntry(ByVal str As String, ByRef Index As Array, ByVal field As Integer, Optional ByVal MaxLines As Integer = 0) As Integer
+    Private Function findRowWithEntry(ByVal str As String, ByRef Index As Array, ByVal field As Integer, Optional ByVal MaxLines As Integer = -1) As Integer
         Dim j As Integer = -1
-        If MaxLines = 0 Or MaxLines > UBound(Index, 1) Then MaxLines = UBound(Index, 1)
+        If MaxLines < 0 Or MaxLines > UBound(Index, 1) Then MaxLines = UBound(Index, 1)
         If field >= LBound(Index, 2) Or field <= UBound(Index, 2) Then
             For k As Integer = LBound(Index, 1) To MaxLines
                 If String.Compare(Index(k, 0), str.ToString) = 0 Then
@@ -342,9 +342,9 @@ Public Class dordanor_Index
         Dim inextIndex As Integer
         Dim MaxLines As Integer
 
-        ' The setting counts rows; the code works with the last row number. Both search helpers
-        ' cap it at the last row of aIndex.
-        MaxLines = My.Settings.MaxLines - 1
+        ' The setting counts rows; the code works with the last row number, kept within the rows
+        ' of aIndex, so a setting of 0 counts as 1.
+        MaxLines = Math.Min(Math.Max(My.Settings.MaxLines - 1, 0), UBound(aIndex, 1))
         inextIndex = -1
 
         DordanorPage.GetActive

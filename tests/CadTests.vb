@@ -48,14 +48,17 @@ Public Class CadTests
     End Sub
 
     <Theory>
-    <InlineData(True, "A,B,C", "B", "A:x|B:NEU|C:x")>
-    <InlineData(True, "A,B,C", "D", "D:NEU|A:x|B:x")>
-    <InlineData(False, "A,,C", "D", "A:x|D:NEU|C:x")>
-    <InlineData(False, "A,B,C", "D", "B:x|C:x|D:NEU")>
-    Public Sub IndexEintragenFollowsInsertRules(insertOrder As Boolean, before As String, index As String, after As String)
+    <InlineData(True, 3, "A,B,C", "B", "A:x|B:NEU|C:x")>
+    <InlineData(True, 3, "A,B,C", "D", "D:NEU|A:x|B:x")>
+    <InlineData(False, 3, "A,,C", "D", "A:x|D:NEU|C:x")>
+    <InlineData(False, 3, "A,B,C", "D", "B:x|C:x|D:NEU")>
+    <InlineData(True, 5, "A,B,C", "D", "D:NEU|A:x|B:x")>
+    <InlineData(False, 0, "A,,C", "D", "D:NEU|:|C:x")>
+    Public Sub IndexEintragenFollowsInsertRules(insertOrder As Boolean, maxLines As Integer, before As String, index As String, after As String)
         WritePage("Musterprojekt", before.Split(","c))
         Ui.Run(Sub()
                    Index_Assistent.My.Settings.insert_order = insertOrder
+                   Index_Assistent.My.Settings.MaxLines = maxLines
                    Index_Assistent.My.Settings.Kurzzeichen = "NEU"
                    Dim main = Index_Assistent.My.Forms.dordanor_Index
                    main.Show()

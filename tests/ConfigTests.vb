@@ -21,6 +21,11 @@ Public Class ConfigTests
                    Assert.Equal(2D, config.iMaxRows.Value)
                    Assert.Equal("XY", config.txtKurz.Text)
                    Assert.False(config.bInsertOrder.Checked)
+
+                   config.Close()
+                   Index_Assistent.My.Settings.MaxLines = 5
+                   main.btnConfig.PerformClick()
+                   Assert.Equal(4D, Index_Assistent.My.Forms.Config.iMaxRows.Value)
                End Sub)
     End Sub
 
