@@ -412,7 +412,7 @@ Public Class dordanor_Index
         End If
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnHelp.Click
+    Private Sub btnHelp_Click(sender As Object, e As EventArgs) Handles btnHelp.Click
         Dim docpath As String
         docpath = My.Application.Info.DirectoryPath & "\Doku\Index Assistent.pdf"
         Try
