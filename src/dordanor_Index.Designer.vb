@@ -24,7 +24,7 @@ Partial Class dordanor_Index
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(dordanor_Index))
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.txtPorjekt = New System.Windows.Forms.Label()
+        Me.txtProjekt = New System.Windows.Forms.Label()
         Me.txtAnlage = New System.Windows.Forms.Label()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.txtSeite = New System.Windows.Forms.Label()
@@ -54,10 +54,10 @@ Partial Class dordanor_Index
         resources.ApplyResources(Me.Label1, "Label1")
         Me.Label1.Name = "Label1"
         '
-        'txtPorjekt
+        'txtProjekt
         '
-        resources.ApplyResources(Me.txtPorjekt, "txtPorjekt")
-        Me.txtPorjekt.Name = "txtPorjekt"
+        resources.ApplyResources(Me.txtProjekt, "txtProjekt")
+        Me.txtProjekt.Name = "txtProjekt"
         '
         'txtAnlage
         '
@@ -200,7 +200,7 @@ Partial Class dordanor_Index
         Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.txtAnlage)
         Me.Controls.Add(Me.Label5)
-        Me.Controls.Add(Me.txtPorjekt)
+        Me.Controls.Add(Me.txtProjekt)
         Me.Controls.Add(Me.Label1)
         Me.Name = "dordanor_Index"
         Me.ResumeLayout(False)
@@ -208,7 +208,7 @@ Partial Class dordanor_Index
 
     End Sub
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents txtPorjekt As System.Windows.Forms.Label
+    Friend WithEvents txtProjekt As System.Windows.Forms.Label
     Friend WithEvents txtAnlage As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents txtSeite As System.Windows.Forms.Label

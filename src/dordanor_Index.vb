@@ -38,7 +38,7 @@ Public Class dordanor_Index
             dordanorCheckProjOpen = False
             MsgBox("Kein Projekt geöffnet")
         Else
-            txtPorjekt.Text = DordanorProj.GetActive
+            txtProjekt.Text = DordanorProj.GetActive
             dordanorCheckProjOpen = True
         End If
 
@@ -98,7 +98,7 @@ Public Class dordanor_Index
         inst = DordanorPage.Inst
         page = DordanorPage.Page
 
-        txtPorjekt.Text = project
+        txtProjekt.Text = project
 
         txtAnlage.Text = inst
         txtSeite.Text = page
@@ -163,7 +163,7 @@ Public Class dordanor_Index
         inst = DordanorPage.Inst
         page = DordanorPage.Page
 
-        txtPorjekt.Text = project
+        txtProjekt.Text = project
 
         txtAnlage.Text = inst
         txtSeite.Text = page
@@ -198,11 +198,11 @@ Public Class dordanor_Index
     ''' Marshals the text to the UI thread when called from another thread.
     ''' </summary>
     Private Sub SetTextProject(ByVal [text] As String)
-        If Me.txtPorjekt.InvokeRequired Then
+        If Me.txtProjekt.InvokeRequired Then
             Dim d As New SetTextCallback(AddressOf SetTextProject)
             Me.Invoke(d, New Object() {[text]})
         Else
-            Me.txtPorjekt.Text = [text]
+            Me.txtProjekt.Text = [text]
         End If
     End Sub
 

@@ -37,7 +37,7 @@ Public Class CadTests
                    Dim main = Index_Assistent.My.Forms.dordanor_Index
                    main.Show()
                    main.btnCheckSeite.PerformClick()
-                   Assert.Equal("Musterprojekt", main.txtPorjekt.Text)
+                   Assert.Equal("Musterprojekt", main.txtProjekt.Text)
                    Assert.Equal("Anlage 1", main.txtAnlage.Text)
                    Assert.Equal("7", main.txtSeite.Text)
                    Assert.Equal(4, main.lstView.Items.Count)
