@@ -275,8 +275,6 @@ Public Class dordanor_Index
     End Sub
 
     Private Sub btnAddIndex_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddIndex.Click
-        Dim erzeilid As Integer
-        erzeilid = -1
         ' A blank index is rejected before the CAD system is contacted.
         If String.IsNullOrWhiteSpace(strIndex.Text) Then
             MsgBox("Kein Index im Feld ""Index"" eingetragen!", MsgBoxStyle.Critical, "Fehler")
@@ -323,7 +321,7 @@ Public Class dordanor_Index
         If MaxLines < 0 Or MaxLines > UBound(Index, 1) Then MaxLines = UBound(Index, 1)
         If field >= LBound(Index, 2) Or field <= UBound(Index, 2) Then
             For k As Integer = LBound(Index, 1) To MaxLines
-                If String.Compare(Index(k, 0), str.ToString) = 0 Then
+                If String.Compare(Index(k, 0), str) = 0 Then
                     j = k
                     Exit For
                 End If
